@@ -4,7 +4,7 @@ Imports System.IO
 Partial Public Class Home_Form
     Inherits System.Windows.Forms.Form
 
-    Private Sub Home_Form_Load(sender As Object, e As EventArgs)
+    Private Sub Home_Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Size = New Size(840, 467)
 
         'Default configuration :
