@@ -536,13 +536,13 @@ Partial Public Class Home_Form
     End Sub
 
 
-    Private Sub SaveMyDownload_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SaveMyHomeDownload.FileOk
+    Private Sub SaveMyDownload_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SaveMyHomeDownload.FileOk, SaveMyDownload.FileOk
         If IsDownloadInProgress = False Then
             ' Start counting time
             sw = Stopwatch.StartNew()
             ' Start Download !
             Dim downloadUrl As New Uri(My.Settings.Server + "/mstore/apps/" + DownloadName)
-            Downloader.DownloadFileAsync(downloadUrl, SaveMyHomeDownload.FileName)
+            Downloader.DownloadFileAsync(downloadUrl, sender.FileName)
             DownloadingName.Text = FinalName
             IsDownloadInProgress = True
             Download_Panel.Visible = True
@@ -642,6 +642,36 @@ Partial Public Class Home_Form
 
         download_file_home()
 
+    End Sub
+
+    Private Sub App_Download_Click(sender As Object, e As EventArgs) Handles App_Download1.Click, App_Download2.Click, App_Download3.Click, App_Download4.Click, App_Download5.Click, App_Download6.Click, App_Download7.Click, App_Download8.Click, App_Download9.Click, App_Download10.Click, App_Download11.Click, App_Download12.Click, App_Download13.Click, App_Download14.Click, App_Download15.Click, App_Download16.Click, App_Download17.Click, App_Download18.Click, App_Download19.Click, App_Download20.Click, App_Download21.Click
+        Dim number As Integer = sender.Name.Substring("App_Download".Length)
+        ' design_apps gives App_Label1..17 the entries 20..36 and App_Label18..21 the entries 38..41.
+        If number <= 17 Then
+            select_download(number + 19, "apps" & number)
+        Else
+            select_download(number + 20, "apps" & number)
+        End If
+    End Sub
+
+    Private Sub Update_Download_Click(sender As Object, e As EventArgs) Handles Update_Download1.Click, Update_Download2.Click, Update_Download3.Click, Update_Download4.Click, Update_Download5.Click, Update_Download6.Click, Update_Download7.Click, Update_Download8.Click, Update_Download9.Click, Update_Download10.Click, Update_Download11.Click, Update_Download12.Click, Update_Download13.Click, Update_Download14.Click
+        Dim number As Integer = sender.Name.Substring("Update_Download".Length)
+        ' design_updates gives UpdateLabel1..14 the entries 42..55.
+        select_download(number + 41, "update" & number)
+    End Sub
+
+    Sub select_download(index As Integer, name As String)
+        ExtensionList.SelectedIndex = index
+        DownloadName = name + ExtensionList.SelectedItem.ToString
+        NameList.SelectedIndex = index
+        FinalName = NameList.SelectedItem.ToString + ExtensionList.SelectedItem.ToString
+
+        download_file()
+    End Sub
+
+    Private Sub Cancel_Download_Click(sender As Object, e As EventArgs) Handles Cancel_Download.Click
+        IsDownloadCanceled = True
+        Downloader.CancelAsync()
     End Sub
 
 End Class

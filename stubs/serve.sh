@@ -11,7 +11,7 @@ cp "$stubs/setup/bin/Setup.exe" "$stubs/server/mstore/update/lastversion.exe"
 cp "$stubs/setup/bin/Setup.exe" "$stubs/server/mstore/repo/packages/hello.exe"
 cp "$stubs/setup/bin/Setup.exe" "$stubs/server/mstore/repo/packages/world.exe"
 # A large file, so that a download can be cancelled before it ends (sparse: no disk is used).
-truncate -s 300M "$stubs/server/mstore/apps/r2.txt"
+truncate -s 4G "$stubs/server/mstore/apps/r2.txt"
 export STUBS="$stubs"
 exec unshare -m bash -c '
   mount --bind "$STUBS/hosts" /etc/hosts

@@ -74,6 +74,31 @@ Module UI
         Return condition()
     End Function
 
+    ''' <summary>
+    ''' Runs action and answers the modal dialog that it opens (a save dialog, which saves into the
+    ''' working folder, or a message box) with the button of that text. Returns what a message box
+    ''' said.
+    ''' </summary>
+    Function Answer(action As Action, Optional button As String = "Save") As String
+        Dim said As String = Nothing
+        Dim timer As New Windows.Forms.Timer() With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
+                If dialog Is Nothing Then Return
+                timer.Stop()
+                ' The save dialog opens in the folder last used: type the name into the working folder.
+                Dim name = dialog.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                If name IsNot Nothing Then name.Text = Path.GetFullPath(name.Text)
+                said = TryCast(dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(dialog), String)
+                dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
+            End Sub
+        timer.Start()
+        action()
+        timer.Dispose()
+        Return said
+    End Function
+
     Function Shown(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
     End Function

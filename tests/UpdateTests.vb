@@ -13,11 +13,13 @@ Public Class UpdateTests
     Sub The_same_version_offers_nothing()
         Run(Sub()
                 CopyLists()
-                Settings.Server = Address & "none/"
                 Dim home = Forms.Home_Form
+                ' The check runs once the same version stands in version.txt.
+                home.UpdateTimer.Stop()
                 home.Show()
                 Assert.True(WaitFor(Function() Not home.UpdateApp.IsBusy))
-                File.WriteAllText("version.txt", GetType(Home_Form).Assembly.GetName().Version.ToString() & vbLf & "1.0" & vbLf)
+                File.WriteAllText("version.txt", GalleRix.My.MyProject.Application.Info.Version.ToString() & vbLf & "1.0" & vbLf)
+                home.UpdateTimer.Start()
                 Assert.True(WaitFor(Function() Not home.UpdateTimer.Enabled, 3))
                 Assert.Equal("1.0", Settings.NewVersion)
                 Assert.Null(Shown(Of App_Update)())

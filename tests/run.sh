@@ -7,4 +7,4 @@ dotnet build tests/GalleRix.Tests.vbproj -nologo -v q
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 export XDG_DATA_HOME=$(mktemp -d)
 bash stubs/serve.sh xvfb-run -a mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
-  tests/bin/Debug/net48/GalleRix.Tests.dll -parallel none "$@"
+  tests/bin/Debug/net48/GalleRix.Tests.dll -parallel none -noappdomain "$@"
