@@ -222,7 +222,7 @@ Public Class CLI
                         arg1 = "Launching " & arg2 & "..." 'Launching package
                         CLI_Add_line() 'New line into the CLI
 
-                        arg3 = "download\" & ListBox1.SelectedItem.ToString() & ListBox3.SelectedItem.ToString() 'File download path
+                        arg3 = "download/" & ListBox1.SelectedItem.ToString() & ListBox3.SelectedItem.ToString() 'File download path
                         arg1 = "Location: " & arg3 'Display Location working
                         CLI_Add_line() 'New line into the CLI
 

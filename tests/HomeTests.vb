@@ -13,12 +13,6 @@ Public Class HomeTests
             End Sub)
     End Sub
 
-    Private Function ShowHome() As Home_Form
-        CopyLists()
-        Forms.Home_Form.Show()
-        Return Forms.Home_Form
-    End Function
-
     Private Sub AssertDownloaded(home As Home_Form, saved As String, served As String)
         Assert.True(WaitFor(Function() Not home.Download_Panel.Visible))
         Assert.Equal(Server.Served("mstore/apps/" & served), File.ReadAllText(saved))

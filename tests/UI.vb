@@ -2,15 +2,12 @@ Imports System.Reflection
 Imports System.Threading
 
 ''' <summary>
-''' Drives the program's forms as a user would, all on one STA thread that pumps its messages
-''' (the program's default form instances are per thread, and Mono posts the web clients' events
-''' to the first thread that made a form). Each test starts in a fresh working folder with the
-''' settings reset, and ends with every form disposed.
+''' Drives the program's forms as a user would, on an STA thread that pumps its messages, in a
+''' fresh working folder. tests/run.sh runs each test in a process of its own, with its own
+''' settings: the program's forms, timers and web clients outlive a test.
 ''' </summary>
 Module UI
     Friend ReadOnly Settings As GalleRix.My.MySettings = GalleRix.My.MySettings.Default
-    Private ReadOnly Work As New Concurrent.BlockingCollection(Of Action)
-    Private ReadOnly Worker As Thread = StartWorker()
 
     Friend ReadOnly Property Forms As GalleRix.My.MyProject.MyForms
         Get
@@ -18,50 +15,23 @@ Module UI
         End Get
     End Property
 
-    Private Function StartWorker() As Thread
-        Dim worker As New Thread(
-            Sub()
-                ' Mono starts a timer only on a thread that has a message queue: make this one's.
-                Application.DoEvents()
-                For Each job In Work.GetConsumingEnumerable()
-                    job()
-                Next
-            End Sub)
-        worker.IsBackground = True
-        worker.SetApartmentState(ApartmentState.STA)
-        worker.Start()
-        Return worker
-    End Function
-
     Sub Run(body As Action)
         Dim failure As Exception = Nothing
-        Dim done As New ManualResetEventSlim()
-        Work.Add(
+        Dim thread As New Thread(
             Sub()
                 Directory.SetCurrentDirectory(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName)
-                Settings.Reset()
+                ' Mono starts a timer only on a thread that has a message queue: make this one's.
+                Application.DoEvents()
                 Try
                     body()
                 Catch ex As Exception
                     failure = ex
-                Finally
-                    DisposeForms()
-                    done.Set()
                 End Try
             End Sub)
-        done.Wait()
+        thread.SetApartmentState(ApartmentState.STA)
+        thread.Start()
+        thread.Join()
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
-    End Sub
-
-    ''' <summary>Disposes the open forms and the default instances, shown or not.</summary>
-    Private Sub DisposeForms()
-        Dim flags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance
-        Dim defaults = Forms.GetType().GetFields(flags).Select(Function(field) TryCast(field.GetValue(Forms), Form))
-        For Each form In defaults.Concat(Application.OpenForms.Cast(Of Form)()).Where(Function(f) f IsNot Nothing).Distinct().ToList()
-            ' Home_Form has no Dispose of its own: its timers would tick on into the next test.
-            TryCast(form.GetType().GetField("components", flags)?.GetValue(form), IDisposable)?.Dispose()
-            form.Dispose()
-        Next
     End Sub
 
     ''' <summary>Pumps messages until the condition holds or the time is up.</summary>
@@ -75,28 +45,60 @@ Module UI
     End Function
 
     ''' <summary>
-    ''' Runs action and answers the modal dialog that it opens (a save dialog, which saves into the
-    ''' working folder, or a message box) with the button of that text. Returns what a message box
-    ''' said.
+    ''' Runs action, and inDialog on the modal dialog that it opens, from a timer tick while the
+    ''' dialog is up.
     ''' </summary>
-    Function Answer(action As Action, Optional button As String = "Save") As String
-        Dim said As String = Nothing
+    Sub Modal(action As Action, inDialog As Action(Of Form))
+        Dim failure As Exception = Nothing
         Dim timer As New Windows.Forms.Timer() With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
                 Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
                 If dialog Is Nothing Then Return
                 timer.Stop()
-                ' The save dialog opens in the folder last used: type the name into the working folder.
-                Dim name = dialog.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                If name IsNot Nothing Then name.Text = Path.GetFullPath(name.Text)
-                said = TryCast(dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(dialog), String)
-                dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
+                Try
+                    inDialog(dialog)
+                Catch ex As Exception
+                    failure = ex
+                    dialog.Close()
+                End Try
             End Sub
         timer.Start()
         action()
         timer.Dispose()
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>
+    ''' Runs action and answers the modal dialog that it opens (a save dialog, which saves into the
+    ''' working folder, or a message box) with the button of that text. Returns what a message box
+    ''' said.
+    ''' </summary>
+    Function Answer(action As Action, Optional button As String = "Save") As String
+        Dim said As String = Nothing
+        Modal(action,
+              Sub(dialog)
+                  ' The save dialog opens in the folder last used: type the name into the working folder.
+                  Dim name = dialog.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                  If name IsNot Nothing Then name.Text = Path.GetFullPath(name.Text)
+                  said = TryCast(dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(dialog), String)
+                  dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
+              End Sub)
         Return said
+    End Function
+
+    ''' <summary>Clicks a control that has no PerformClick, such as a label.</summary>
+    Sub Click(control As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The file's text, or Nothing while it is missing or still being written.</summary>
+    Function Written(file As String) As String
+        Try
+            Return IO.File.ReadAllText(file)
+        Catch ex As IOException
+            Return Nothing
+        End Try
     End Function
 
     Function Shown(Of T As Form)() As T
@@ -128,6 +130,7 @@ Module Server
     Sub AfterSplash()
         Settings.Server = Address
         Settings.Language = "EN"
+        Settings.Save()
     End Sub
 
     ''' <summary>Puts the three catalogue lists where Updating_Repo leaves them.</summary>
@@ -137,4 +140,12 @@ Module Server
             File.WriteAllText(list & ".mstore", Served("mstore/apps/data/" & list & ".mstore"))
         Next
     End Sub
+
+    ''' <summary>Shows the home window without its own-update check, which has tests of its own.</summary>
+    Function ShowHome() As Home_Form
+        CopyLists()
+        Forms.Home_Form.UpdateTimer.Stop()
+        Forms.Home_Form.Show()
+        Return Forms.Home_Form
+    End Function
 End Module
