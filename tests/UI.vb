@@ -7,7 +7,11 @@ Imports System.Threading
 ''' settings: the program's forms, timers and web clients outlive a test.
 ''' </summary>
 Module UI
-    Friend ReadOnly Settings As GalleRix.My.MySettings = GalleRix.My.MySettings.Default
+    Friend ReadOnly Property Settings As GalleRix.My.MySettings
+        Get
+            Return GalleRix.My.MySettings.Default
+        End Get
+    End Property
 
     Friend ReadOnly Property Forms As GalleRix.My.MyProject.MyForms
         Get

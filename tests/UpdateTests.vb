@@ -71,6 +71,27 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
+    Sub Never_is_kept_by_the_next_start_when_the_program_ends()
+        Run(Sub()
+                ' The program runs as its Main runs it; a timer answers the offer, then closes the home window.
+                Dim timer As New Windows.Forms.Timer() With {.Interval = 100}
+                AddHandler timer.Tick,
+                    Sub()
+                        Dim offer = Shown(Of App_Update)()
+                        If offer Is Nothing Then Return
+                        timer.Stop()
+                        offer.SelectedTime.SelectedIndex = 3
+                        offer.Cancel_Button.PerformClick()
+                        Forms.Home_Form.Close()
+                    End Sub
+                timer.Start()
+                GalleRix.My.MyProject.Application.Run({})
+                Settings.Reload()
+                Assert.True(Settings.NeverUpdate)
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub Update_download_cancelled_shows_the_home_window()
         Run(Sub()
                 CopyLists()
