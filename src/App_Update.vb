@@ -38,23 +38,24 @@ Public Class App_Update
     Private Sub App_Update_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If My.Settings.NeverUpdate = True Then
             Me.Close()
+            Exit Sub
         End If
         ' Index 0 is preselected so Install Later always matches a branch, defaulting to 5
         ' minutes.
         SelectedTime.SelectedIndex = 0
         Me.TopMost = True
         My.Computer.Audio.PlaySystemSound(System.Media.SystemSounds.Asterisk)
-        ' On "2000" and "XP" the font is loaded from a file relative to the working directory, and
+        ' On "2000" and "XP" the font is loaded from a file in the program folder, and
         ' Families(0) needs that file to load.
         If My.Settings.OSShortName = "2000" Then
             Dim My_Font_Collection = New System.Drawing.Text.PrivateFontCollection
-            My_Font_Collection.AddFontFile("font/Segoe UI.ttf")
+            My_Font_Collection.AddFontFile(Application.StartupPath & "/font/Segoe UI.ttf")
             Label_Update.Font = New System.Drawing.Font(My_Font_Collection.Families(0), 20, System.Drawing.FontStyle.Regular)
 
         ElseIf My.Settings.OSShortName = "XP" Then
             'we load font for XP 
             Dim My_Font_Collection_XP = New System.Drawing.Text.PrivateFontCollection
-            My_Font_Collection_XP.AddFontFile("font/Segoe UI.ttf")
+            My_Font_Collection_XP.AddFontFile(Application.StartupPath & "/font/Segoe UI.ttf")
             Label_Update.Font = New System.Drawing.Font(My_Font_Collection_XP.Families(0), 20, System.Drawing.FontStyle.Regular)
         Else
             'we are under vista, we use the default font
@@ -101,7 +102,6 @@ Public Class App_Update
             ' ".../mstore/update/patchnote.FR.txt".
             Dim uriDownload As New Uri(My.Settings.Server & "mstore/update/patchnote." & My.Settings.Language & ".txt")
             DownloadPatchNote.DownloadFileAsync(uriDownload, "patchnote.txt")
-            loadpatchnote.Start()
         Catch ex As Exception
             Error_Form.Show()
             If My.Settings.Language = "EN" Then
@@ -133,6 +133,7 @@ Public Class App_Update
         ' The text is read only while i is 0. Once i is 1, later ticks do not refill the box.
         If i = 0 Then
             RichTextBox1.Text = objReader.ReadToEnd()
+            objReader.Close()
             i = 1
         ElseIf i = 1 Then
             objReader.Close()
@@ -140,6 +141,15 @@ Public Class App_Update
             i = 1
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' The patch note is read only once its download has completed, neither failed nor cancelled.
+    ''' </summary>
+    Private Sub DownloadPatchNote_DownloadFileCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles DownloadPatchNote.DownloadFileCompleted
+        If e.Error Is Nothing AndAlso Not e.Cancelled Then
+            loadpatchnote.Start()
+        End If
     End Sub
 
     Private Sub End_App_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)

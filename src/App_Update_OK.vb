@@ -22,11 +22,11 @@ Public Class App_Update_OK
         End If
         If My.Settings.OSShortName = "2000" Then
             Dim Pri = New System.Drawing.Text.PrivateFontCollection()
-            Pri.AddFontFile("font/Segoe UI.ttf")
+            Pri.AddFontFile(Application.StartupPath & "/font/Segoe UI.ttf")
             Label_Update.Font = New System.Drawing.Font(Pri.Families(0), 20, FontStyle.Regular)
         ElseIf My.Settings.OSShortName = "XP" Then
             Dim Pri = New System.Drawing.Text.PrivateFontCollection()
-            Pri.AddFontFile("font/Segoe UI.ttf")
+            Pri.AddFontFile(Application.StartupPath & "/font/Segoe UI.ttf")
             Label_Update.Font = New System.Drawing.Font(Pri.Families(0), 20, FontStyle.Regular)
         Else
             Label_Update.Font = New System.Drawing.Font("Segoe UI", 20, FontStyle.Regular)

@@ -4,12 +4,14 @@ Public Class CLI
     Dim arg1 As String 'Arg for the string (All the line, modifiable or not)
     Dim arg2 As String 'Arg for the file to download
     Dim arg3 As String 'Arg for the path of the file downloaded
-    Dim CLI_WebCLI1 As New Net.WebClient 'web client 1 for updating
-    Dim CLI_WebCLI2 As New Net.WebClient 'web client 2 for updating
-    Dim CLI_WebCLI3 As New Net.WebClient 'web client 3 for updating
+    Dim WithEvents CLI_WebCLI1 As New Net.WebClient 'web client 1 for updating
+    Dim WithEvents CLI_WebCLI2 As New Net.WebClient 'web client 2 for updating
+    Dim WithEvents CLI_WebCLI3 As New Net.WebClient 'web client 3 for updating
     Dim CLI_reader As System.IO.StreamReader
     Dim sw As Stopwatch 'stopwatch for count time
     Dim i As Integer
+    Dim CLI_lists As Integer 'lists that repo update still downloads
+    Dim CLI_lists_failed As Boolean 'a list of repo update failed
 
     Public Sub CLI_Enablebutton()
         CLI_OK_BUTTON.Enabled = True
@@ -82,6 +84,7 @@ Public Class CLI
             CLI_Add_line()
             arg1 = "Error: " & ex.ToString()
             CLI_Add_line()
+            CLI_Enablebutton()
         End Try
     End Sub
 
@@ -89,9 +92,10 @@ Public Class CLI
         CLI_OK_BUTTON.Enabled = False
         If arg1.StartsWith("repo download ") Then 'Download a package
             arg2 = arg1.Replace("repo download ", "") 'Get what we want to donwload (Will be found soon)
+            arg1 = ""
             CLI_Add_line() 'Return Line
             If My.Computer.FileSystem.FileExists("name.mstore") Then
-                If My.Computer.FileSystem.FileExists("name_url.mstore") Then
+                If My.Computer.FileSystem.FileExists("name_url.mstore") AndAlso My.Computer.FileSystem.FileExists("name_extensions.mstore") Then
                     arg1 = "Reading repo's list..." 'Package name
                     CLI_Add_line()
                     Dim lines() As String 'Declaring a string for repo's list (name)
@@ -137,7 +141,7 @@ Public Class CLI
                         'Find the URL of the file
                         Try
                             Dim downloadapp As Uri = New Uri(ListBox2.SelectedItem.ToString()) 'Make sure correct URL
-                            arg3 = "download/" & ListBox1.SelectedItem.ToString() & ListBox3.SelectedItem.ToString() 'File download path
+                            arg3 = "download/" & Path.GetFileName(ListBox1.SelectedItem.ToString() & ListBox3.SelectedItem.ToString()) 'File download path, kept in the folder
                             arg1 = "URL: " & ListBox2.SelectedItem.ToString() 'Display URL DL working
                             CLI_Add_line() 'New line into the CLI
                             arg1 = "Output: " & arg3 'Display output path working
@@ -150,6 +154,7 @@ Public Class CLI
                                     ListBox1.SelectedIndex = 0 'Disabling selectedindex
                                     sw = System.Diagnostics.Stopwatch.StartNew() 'Enable stopwatch to count time
                                 Catch ex As Exception
+                                    CLI_Enablebutton()
                                     arg1 = "The package you searched isn't available or the server is down." 'The package you searched isn't available
                                     CLI_Add_line() 'New line into the CLI
                                 End Try
@@ -185,7 +190,7 @@ Public Class CLI
         ElseIf arg1.StartsWith("repo run ") Then 'Run a package
             arg2 = arg1.Replace("repo run ", "") 'Get what we want to run (Will be found soon)
             If My.Computer.FileSystem.FileExists("name.mstore") Then
-                If My.Computer.FileSystem.FileExists("name_url.mstore") Then
+                If My.Computer.FileSystem.FileExists("name_url.mstore") AndAlso My.Computer.FileSystem.FileExists("name_extensions.mstore") Then
                     arg1 = "Reading repo's list..." 'Package name
                     CLI_Add_line()
                     Dim lines() As String 'Declaring a string
@@ -222,7 +227,7 @@ Public Class CLI
                         arg1 = "Launching " & arg2 & "..." 'Launching package
                         CLI_Add_line() 'New line into the CLI
 
-                        arg3 = "download/" & ListBox1.SelectedItem.ToString() & ListBox3.SelectedItem.ToString() 'File download path
+                        arg3 = "download/" & Path.GetFileName(ListBox1.SelectedItem.ToString() & ListBox3.SelectedItem.ToString()) 'File download path, kept in the folder
                         arg1 = "Location: " & arg3 'Display Location working
                         CLI_Add_line() 'New line into the CLI
 
@@ -279,6 +284,8 @@ Public Class CLI
             End If
             arg1 = "Downloading new files..." 'Downloading new files
             CLI_Add_line()
+            CLI_lists = 3
+            CLI_lists_failed = False
             arg1 = "Server: http://repo-host.example"
             CLI_Add_line()
             arg1 = "http://repo-host.example/mstore/repo/name.mstore" 'Make sure correct URL
@@ -292,10 +299,6 @@ Public Class CLI
             arg1 = "http://repo-host.example/mstore/repo/name_extensions.mstore" 'Make sure correct URL
             Dim downloadterm3 As Uri = New Uri(arg1)
             CLI_WebCLI3.DownloadFileAsync(downloadterm3, "name_extensions.mstore") 'Retrieve the repo's list (name_extension)
-
-            arg1 = "Repo is now up to date !" 'Downloading new files
-            CLI_Add_line()
-            CLI_Enablebutton()
         ElseIf arg1.StartsWith("repo clear") Then
             arg2 = arg1.Replace("repo clear ", "") 'Get what we want to clear (Don't replace anything)
             arg1 = "clearing download directory..."
@@ -304,10 +307,13 @@ Public Class CLI
                 System.IO.Directory.Delete("download", True) 'Delete folder and subfolder
                 arg1 = "Directory cleared !" 'Directory cleared
                 CLI_Add_line() 'New line into the CLI
-            Catch ex As Exception
-                arg1 = "The directory was already cleared." 'Delete Directory except is any
+            Catch ex As DirectoryNotFoundException
+                arg1 = "The directory was already cleared." 'No directory to delete
                 CLI_Add_line() 'New line into the CLI
                 CLI_Enablebutton()
+            Catch ex As Exception
+                arg1 = "Error: " & ex.Message 'The directory can't be deleted
+                CLI_Add_line() 'New line into the CLI
             End Try
             CLI_Enablebutton()
         ElseIf arg1.StartsWith("repo list") Then
@@ -405,7 +411,7 @@ Public Class CLI
     Private Sub CLI_DownloadClient_DownloadProgressChanged(sender As System.Object, e As System.Net.DownloadProgressChangedEventArgs) Handles CLI_DownloadClient.DownloadProgressChanged
         Dim DownloadSpeed As Decimal 'Speed Live per sec
         Dim DownloadSpeedAjust As Decimal 'Rounded speed
-        DownloadSpeed = ((e.BytesReceived / sw.ElapsedMilliseconds) / 1000) 'Get the download speed (MB per sec)
+        DownloadSpeed = ((e.BytesReceived / Math.Max(sw.ElapsedMilliseconds, 1)) / 1000) 'Get the download speed (MB per sec)
         DownloadSpeedAjust = Math.Round(DownloadSpeed, 2) 'Ajust the download speed, a float with just 2 digit after the comma 
         arg1 = "Download progress: " & e.ProgressPercentage & "% | Download Speed: " & DownloadSpeedAjust.ToString() & " MB/s" 'Return the information about the download 
         CLI_timer_download.Start() 'Timer start
@@ -413,14 +419,35 @@ Public Class CLI
 
     Private Sub CLI_DownloadClient_DownloadFileCompleted(sender As System.Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles CLI_DownloadClient.DownloadFileCompleted
         CLI_timer_download.Stop() 'Timer stop
-        'Return success message
-        arg1 = "Download completed !" 'Downloading complete
-        CLI_Modify_line() 'New line into the CLI
-        arg1 = "The file is in " & arg3 'Return success output message
-        CLI_Add_line() 'New line into the CLI
+        If e.Error IsNot Nothing Then
+            arg1 = "The package you searched isn't available or the server is down." 'The download failed
+            CLI_Add_line() 'New line into the CLI
+        Else
+            'Return success message
+            arg1 = "Download completed !" 'Downloading complete
+            CLI_Modify_line() 'New line into the CLI
+            arg1 = "The file is in " & arg3 'Return success output message
+            CLI_Add_line() 'New line into the CLI
+        End If
         CLI_Enablebutton()
         sw.Stop() 'Reset stopwatch, important
         sw.Reset() 'Reset.
+    End Sub
+
+    Private Sub CLI_WebCLI_DownloadFileCompleted(sender As System.Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles CLI_WebCLI1.DownloadFileCompleted, CLI_WebCLI2.DownloadFileCompleted, CLI_WebCLI3.DownloadFileCompleted
+        If e.Error IsNot Nothing Then
+            CLI_lists_failed = True
+            arg1 = "Error: " & e.Error.Message 'A list can't be downloaded
+            CLI_Add_line()
+        End If
+        CLI_lists -= 1
+        If CLI_lists = 0 Then 'Once the three lists are in
+            If CLI_lists_failed = False Then
+                arg1 = "Repo is now up to date !"
+                CLI_Add_line()
+            End If
+            CLI_Enablebutton()
+        End If
     End Sub
     Private Sub CLI_accesstimer_Tick(sender As Object, e As EventArgs) Handles CLI_accesstimer.Tick
         arg1 = "...and..."

@@ -8,11 +8,11 @@ Public Class Checking_PC
 
         If My.Settings.OSShortName = "2000" Then
             Dim Pri = New System.Drawing.Text.PrivateFontCollection()
-            Pri.AddFontFile("font/Segoe UI.ttf")
+            Pri.AddFontFile(Application.StartupPath & "/font/Segoe UI.ttf")
             Label_CheckingPC.Font = New System.Drawing.Font(Pri.Families(0), 20, FontStyle.Regular)
         ElseIf My.Settings.OSShortName = "XP" Then
             Dim Pri = New System.Drawing.Text.PrivateFontCollection()
-            Pri.AddFontFile("font/Segoe UI.ttf")
+            Pri.AddFontFile(Application.StartupPath & "/font/Segoe UI.ttf")
             Label_CheckingPC.Font = New System.Drawing.Font(Pri.Families(0), 20, FontStyle.Regular)
             Windows = My.Computer.Info.OSFullName.ToString
         Else

@@ -7,13 +7,13 @@ Public Class Error_Form
         ' installed font by name.
         If My.Settings.OSShortName = "2000" Then
             Dim M As New PrivateFontCollection()
-            ' The path is relative to the working directory, and AddFontFile throws if the file is
+            ' The file is in the program folder, and AddFontFile throws if it is
             ' missing.
-            M.AddFontFile("font/Segoe UI.ttf")
+            M.AddFontFile(Application.StartupPath & "/font/Segoe UI.ttf")
             Me.Error_Label.Font = New Font(M.Families(0), 20, FontStyle.Regular)
         ElseIf My.Settings.OSShortName = "XP" Then
             Dim M As New PrivateFontCollection()
-            M.AddFontFile("font/Segoe UI.ttf")
+            M.AddFontFile(Application.StartupPath & "/font/Segoe UI.ttf")
             Me.Error_Label.Font = New Font(M.Families(0), 20, FontStyle.Regular)
         Else
             Me.Error_Label.Font = New Font("Segoe UI", 20, FontStyle.Regular)

@@ -283,6 +283,9 @@ Partial Public Class Home_Form
         Dim ulines() As String
         ulines = File.ReadAllLines("ulist.mstore")
         Me.URLList.Items.AddRange(ulines)
+        appsliststream.Close()
+        extlist.Close()
+        urllist.Close()
         OpenSlider1.ImageLocation = My.Settings.Server + "mstore/sliders/openslider1.png"
         OpenBox1.ImageLocation = My.Settings.Server + "mstore/sliders/openbox1.png"
         OpenBox2.ImageLocation = My.Settings.Server + "mstore/sliders/openbox2.png"
@@ -352,6 +355,8 @@ Partial Public Class Home_Form
     End Sub
 
     Private Sub UpdateTimer_Tick(sender As Object, e As EventArgs) Handles UpdateTimer.Tick
+        ' version.txt is read once its download has ended.
+        If UpdateApp.IsBusy Then Exit Sub
         Try
             Dim version_R As New System.IO.StreamReader("version.txt")
             If version_R.ReadLine = My.Application.Info.Version.ToString Then
@@ -367,11 +372,19 @@ Partial Public Class Home_Form
                 End If
 
             End If
+            version_R.Close()
         Catch ex As Exception
 
         End Try
 
 
+    End Sub
+
+    Private Sub UpdateApp_DownloadFileCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles UpdateApp.DownloadFileCompleted
+        ' A version.txt that failed to download is not read.
+        If e.Error IsNot Nothing OrElse e.Cancelled Then
+            UpdateTimer.Stop()
+        End If
     End Sub
 
     Private Sub Button13_Click(sender As Object, e As EventArgs)
@@ -567,7 +580,7 @@ Partial Public Class Home_Form
     Private Sub Downloader_DownloadProgressChanged(sender As Object, e As System.Net.DownloadProgressChangedEventArgs) Handles Downloader.DownloadProgressChanged
         ProgressBar1.Value = e.ProgressPercentage
         DownloadPercent.Text = e.ProgressPercentage & " %"
-        Dim speedTemp As Decimal = CDec(e.BytesReceived / sw.ElapsedMilliseconds / 1000)
+        Dim speedTemp As Decimal = CDec(e.BytesReceived / Math.Max(sw.ElapsedMilliseconds, 1) / 1000)
         Dim sus As Decimal = Math.Round(speedTemp, 2)
         SpeedMeter.Text = sus.ToString + " MB/s"
         'GalleRix download speed
@@ -590,7 +603,13 @@ Partial Public Class Home_Form
             End If
         End If
 
-        MIcon.ShowBalloonTip(5000)
+        ' Success is told only for a download that neither failed nor was cancelled.
+        If e.Error Is Nothing AndAlso Not e.Cancelled Then
+            MIcon.ShowBalloonTip(5000)
+        ElseIf Not e.Cancelled Then
+            Error_Form.Show()
+            Error_Form.RichTextBox1.Text = e.Error.ToString
+        End If
         sw.Stop()
         sw.Reset()
         SpeedMeter.Text = ".. MB/s"

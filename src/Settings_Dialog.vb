@@ -15,6 +15,7 @@ Public Class Settings_Dialog
         If My.Settings.OSName = "Windows" Then
             MsgBox("Sorry, we've seen that you're using Windows 9x, we can't save settings.")
             Close()
+            Exit Sub
         End If
         App_Update.Close()
         ' NeverUpdate is the inverse of the checkbox.
@@ -94,6 +95,7 @@ Public Class Settings_Dialog
         ' The default instance keeps OptionsShown between openings, so a reopened dialog is reset
         ' to the collapsed state.
         If OptionsShown = "t" Then
+            OptionsShown = ""
             SelectServer_Settings.Visible = True
             TabControl1.Visible = False
             If Option_Settings.Text = "Options <<" Then
@@ -172,16 +174,16 @@ Public Class Settings_Dialog
 
         End If
 
-        ' On these systems the font is loaded from a file relative to the current directory.
+        ' On these systems the font is loaded from a file in the program folder.
         ' Families(0) is the only family that file adds.
         If My.Settings.OSShortName = "2000" Then
             Dim pfc = New System.Drawing.Text.PrivateFontCollection()
-            pfc.AddFontFile("font/Segoe UI.ttf")
+            pfc.AddFontFile(Application.StartupPath & "/font/Segoe UI.ttf")
 
             Label_Settings.Font = New Font(pfc.Families(0), 20, FontStyle.Regular)
         ElseIf My.Settings.OSShortName = "XP" Then
             Dim pfc = New System.Drawing.Text.PrivateFontCollection()
-            pfc.AddFontFile("font/Segoe UI.ttf")
+            pfc.AddFontFile(Application.StartupPath & "/font/Segoe UI.ttf")
 
             Label_Settings.Font = New Font(pfc.Families(0), 20, FontStyle.Regular)
         Else

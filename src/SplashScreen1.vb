@@ -119,7 +119,7 @@ Public NotInheritable Class SplashScreen1
 
     End Sub
 
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseTimer.Tick, CloseTimer.Tick
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseTimer.Tick
         Try
             Dim myEntry As System.Net.IPHostEntry
             ' Only name resolution is tested; no connection is opened. Any exception, not only a

@@ -21,7 +21,7 @@ Public Class Update1
         Select Case My.Settings.OSShortName
             Case "2000"
                 Dim pfc As New PrivateFontCollection()
-                pfc.AddFontFile("font/Segoe UI.ttf")
+                pfc.AddFontFile(Application.StartupPath & "/font/Segoe UI.ttf")
                 Update_Label.Font = New Font(pfc.Families(0), 20, FontStyle.Regular)
                 Label1_ListUpdate.Font = New Font(pfc.Families(0), 20, FontStyle.Regular)
                 Label_DownloadUpdate.Font = New Font(pfc.Families(0), 20, FontStyle.Regular)
@@ -30,7 +30,7 @@ Public Class Update1
                 LabelEnd_SubTitle.Font = New Font(pfc.Families(0), 20, FontStyle.Regular)
             Case "XP"
                 Dim pfc As New PrivateFontCollection
-                pfc.AddFontFile("font/Segoe UI.ttf")
+                pfc.AddFontFile(Application.StartupPath & "/font/Segoe UI.ttf")
                 Update_Label.Font = New Font(pfc.Families(0), 20, FontStyle.Regular)
                 Label1_ListUpdate.Font = New Font(pfc.Families(0), 20, FontStyle.Regular)
                 Label_DownloadUpdate.Font = New Font(pfc.Families(0), 20, FontStyle.Regular)
@@ -139,13 +139,13 @@ Public Class Update1
     End Sub
 
     Private Sub UnZip_Exited(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnZip.Exited
-        ListBox_Install.SelectedIndex = 1
+        ListBox_Install.SelectedIndex = 0
         update_installed = 0
         Checker_Installer.Start()
         My.Computer.FileSystem.DeleteFile("update.7z")
 
-        ListBox_Install.SelectedIndex = 2
-        Install_Update.StartInfo.Arguments = "update " & Application.StartupPath & "\update\" & ListBox_Install.SelectedItem.ToString
+        ListBox_Install.SelectedIndex = 0
+        Install_Update.StartInfo.Arguments = "update """ & Application.StartupPath & "\update\" & ListBox_Install.SelectedItem.ToString & """"
         Install_Update.StartInfo.FileName = "C:\Windows\System32\wusa.exe"
 
         fjfjf.Text = "update " & Application.StartupPath & "\update\" & ListBox_Install.SelectedItem.ToString
@@ -155,19 +155,20 @@ Public Class Update1
     Private update_installed As Integer
     Private Sub Install_Update_Exited(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Install_Update.Exited
         Try
+            update_installed += 1
             If update_installed = Update_Number Then
                 ProgressBar_Install.Value = "100"
             Else
                 ListBox_Install.SelectedIndex += 1
-                update_installed += 1
 
-                Install_Update.StartInfo.Arguments = "update " & Application.StartupPath & "\update\" & ListBox_Install.SelectedItem.ToString
+                Install_Update.StartInfo.Arguments = "update """ & Application.StartupPath & "\update\" & ListBox_Install.SelectedItem.ToString & """"
                 Install_Update.StartInfo.FileName = "C:\Windows\System32\wusa.exe"
                 fjfjf.Text = "update " & Application.StartupPath & "\update\" & ListBox_Install.SelectedItem.ToString
-
+                Install_Update.Start()
             End If
         Catch ex As Exception
-
+            Error_Form.RichTextBox1.Text = ex.ToString
+            Error_Form.Show()
         End Try
     End Sub
 

@@ -99,6 +99,13 @@ Public Class Updating_Repo
     End Sub
 
     Private Sub WebClient1_DownloadFileCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles WebClient1.DownloadFileCompleted
+        ' A failed download stops the chain, as a failed start does.
+        If e.Error IsNot Nothing Then
+            Error_Form.RichTextBox1.Text = e.Error.ToString
+            Error_Form.Show()
+            Me.Close()
+            Exit Sub
+        End If
 
         finishedfile += 1
         ' The three lists download one after another because a WebClient runs one operation at a

@@ -32,8 +32,9 @@ Public Class ConsoleTests
                 Type(cli, "repo download hello")
                 Assert.EndsWith("We can't download it, repo isn't updated. (a file is missing)", cli.CLI_RTB.Text)
                 Type(cli, "repo update")
+                Assert.True(WaitFor(Function() cli.CLI_RTB.Text.EndsWith("Repo is now up to date !")))
                 For Each list In {"name", "name_url", "name_extensions"}
-                    Assert.True(WaitFor(Function() Written(list & ".mstore") = Served("mstore/repo/" & list & ".mstore")))
+                    Assert.Equal(Served("mstore/repo/" & list & ".mstore"), File.ReadAllText(list & ".mstore"))
                 Next
                 Type(cli, "repo list")
                 Assert.Contains("hello" & vbCrLf & "world", cli.CLI_RTB.Text)
@@ -48,6 +49,22 @@ Public Class ConsoleTests
                 Type(cli, "repo clear")
                 Assert.EndsWith("Directory cleared !", cli.CLI_RTB.Text)
                 Assert.False(Directory.Exists("download"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub Repo_download_tells_a_missing_list_and_a_package_the_server_lacks()
+        Run(Sub()
+                Dim cli = Forms.CLI
+                cli.Show()
+                File.WriteAllText("name.mstore", "gone" & vbLf)
+                File.WriteAllText("name_url.mstore", "http://repo-host.example/mstore/repo/packages/gone.exe" & vbLf)
+                Type(cli, "repo download gone")
+                Assert.EndsWith("We can't download it, repo isn't updated. (a file is missing)", cli.CLI_RTB.Text)
+                File.WriteAllText("name_extensions.mstore", ".exe" & vbLf)
+                Type(cli, "repo download gone")
+                Assert.True(WaitFor(Function() cli.CLI_RTB.Text.EndsWith("The package you searched isn't available or the server is down.")))
+                Assert.DoesNotContain("The file is in", cli.CLI_RTB.Text)
             End Sub)
     End Sub
 End Class

@@ -86,6 +86,16 @@ Public Class HomeTests
     End Sub
 
     <Fact>
+    Sub A_download_that_the_server_lacks_shows_the_error()
+        Run(Sub()
+                Dim home = ShowHome()
+                Answer(Sub() home.Download_R_3.PerformClick())
+                Assert.True(WaitFor(Function() Shown(Of Error_Form)() IsNot Nothing))
+                Assert.Contains("404", Forms.Error_Form.RichTextBox1.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub Repository_shows_its_tab()
         Run(Sub()
                 Dim home = ShowHome()

@@ -55,6 +55,18 @@ Public Class CatalogueTests
     End Sub
 
     <Fact>
+    Sub Updating_Repo_with_a_server_that_lacks_the_lists_shows_the_error()
+        Run(Sub()
+                Settings.Server = Address & "download_center/"
+                Forms.Updating_Repo.Show()
+                Assert.True(WaitFor(Function() Shown(Of Error_Form)() IsNot Nothing))
+                Assert.Contains("404", Forms.Error_Form.RichTextBox1.Text)
+                WaitFor(Function() False, 1)
+                Assert.Null(Shown(Of Home_Form)())
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub Error_Form_shows_its_message_and_closes_on_OK()
         Run(Sub()
                 Settings.Language = "FR"

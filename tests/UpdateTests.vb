@@ -27,6 +27,16 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
+    Sub A_version_file_that_the_server_lacks_offers_nothing()
+        Run(Sub()
+                CopyLists()
+                Settings.Server = Address & "download_center/"
+                Forms.Home_Form.Show()
+                Assert.False(WaitFor(Function() Shown(Of App_Update)() IsNot Nothing, 2.5))
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub NeverUpdate_offers_nothing()
         Run(Sub()
                 CopyLists()
