@@ -472,7 +472,7 @@ Public Class CLI
             CLI_Add_line()
         End If
     End Sub
-    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles CLI_OpenAbout.Click
+    Private Sub CLI_OpenAbout_Click(sender As Object, e As EventArgs) Handles CLI_OpenAbout.Click
         CLI_About.Show()
     End Sub
 

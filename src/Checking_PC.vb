@@ -34,7 +34,7 @@ Public Class Checking_PC
         Me.Close()
     End Sub
 
-    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_CheckingPC.Click
+    Private Sub Label_CheckingPC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_CheckingPC.Click
 
     End Sub
 

@@ -391,7 +391,7 @@ Partial Public Class Home_Form
         Download_Panel.Visible = False
     End Sub
 
-    Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Downloads_Button.Click
+    Private Sub Downloads_Button_Click(sender As Object, e As EventArgs) Handles Downloads_Button.Click
         If IsDownloadInProgress = True Then
             If Download_Panel.Visible = False Then
                 Download_Panel.Visible = True
@@ -518,7 +518,7 @@ Partial Public Class Home_Form
 
     End Sub
 
-    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Download_E_4.Click
+    Private Sub Download_E_4_Click(sender As Object, e As EventArgs) Handles Download_E_4.Click
         ExtensionList.SelectedIndex = 11
         DownloadName = "e4" + ExtensionList.SelectedItem.ToString
         NameList.SelectedIndex = 11

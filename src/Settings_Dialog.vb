@@ -204,11 +204,11 @@ Public Class Settings_Dialog
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Option_Settings.Click
+    Private Sub Option_Settings_Click(sender As Object, e As EventArgs) Handles Option_Settings.Click
         Slider.Start()
     End Sub
 
-    Private Sub Violdenfant_Click(sender As Object, e As EventArgs) Handles CLI_Settings.Click
+    Private Sub CLI_Settings_Click(sender As Object, e As EventArgs) Handles CLI_Settings.Click
         CLI.Show()
     End Sub
 
@@ -229,7 +229,7 @@ Public Class Settings_Dialog
     ''' This runs one second (Interval 1000) after the download completes. It reads the file,
     ''' deletes it and stops, so it fires once per download.
     ''' </summary>
-    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles LicenseReader.Tick
+    Private Sub LicenseReader_Tick(sender As Object, e As EventArgs) Handles LicenseReader.Tick
         Dim sr = New StreamReader("lisence.txt")
         RichTextBox1.Text = sr.ReadToEnd
 

@@ -102,7 +102,7 @@ Public NotInheritable Class SplashScreen1
     ''' OpenTimer fires after 3000 ms, before CloseTimer at 4000 ms. This status text is therefore
     ''' shown about one second before the check runs.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenTimer.Tick
+    Private Sub OpenTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenTimer.Tick
         Label1.Text = "Checking network access..."
         If My.Settings.Language = "EN" Then
             Label1.Text = "Checking network access..."
@@ -119,7 +119,7 @@ Public NotInheritable Class SplashScreen1
 
     End Sub
 
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseTimer.Tick
+    Private Sub CloseTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseTimer.Tick
         Try
             Dim myEntry As System.Net.IPHostEntry
             ' Only name resolution is tested; no connection is opened. Any exception, not only a

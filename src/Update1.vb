@@ -74,16 +74,16 @@ Public Class Update1
         End Try
     End Sub
 
-    Private Sub CancelListUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_ListUpdate.Click
+    Private Sub Cancel_ListUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_ListUpdate.Click
         Home_Form.Show()
         Me.Close()
     End Sub
 
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bypass_Download.Tick
+    Private Sub Bypass_Download_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bypass_Download.Tick
         ProgressBar_Download.Increment(10)
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Checker_Download.Tick
+    Private Sub Checker_Download_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Checker_Download.Tick
         If ProgressBar_Download.Value = "100" Then
             TabControl1.SelectedIndex = 2
             Checker_Download.Stop()
@@ -130,7 +130,7 @@ Public Class Update1
         Me.Close()
     End Sub
 
-    Private Sub Reboot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Reboot_End.Click
+    Private Sub Reboot_End_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Reboot_End.Click
         Me.Close()
     End Sub
 

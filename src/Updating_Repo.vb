@@ -4,11 +4,11 @@ Public Class Updating_Repo
     ''' This counts finished downloads, from 0 to 3, and picks which file to fetch next.
     ''' </summary>
     Dim finishedfile As Integer
-    Private Sub ProgressBar1_Click(sender As Object, e As EventArgs) Handles Allfiles.Click
+    Private Sub Allfiles_Click(sender As Object, e As EventArgs) Handles Allfiles.Click
 
     End Sub
 
-    Private Sub ProgressBar2_Click(sender As Object, e As EventArgs) Handles Currentfile.Click
+    Private Sub Currentfile_Click(sender As Object, e As EventArgs) Handles Currentfile.Click
 
     End Sub
 
