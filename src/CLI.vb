@@ -103,17 +103,17 @@ Public Class CLI
                     ListBox1.Items.Clear()
                     ListBox1.Items.AddRange(lines) 'Add the repo's list (name) content to the ListBox1
 
-                    Dim linew() As String 'Declaring a string for repo's list (name_url)
-                    linew = System.IO.File.ReadAllLines("name_url.mstore") 'Read all lines from name_url.mstore to put them into linew()
+                    Dim urls() As String 'Declaring a string for repo's list (name_url)
+                    urls = System.IO.File.ReadAllLines("name_url.mstore") 'Read all lines from name_url.mstore to put them into urls()
                     ListBox2.Items.Clear()
-                    ListBox2.Items.AddRange(linew) 'Add the repo's list (name_url) content to the ListBox2
+                    ListBox2.Items.AddRange(urls) 'Add the repo's list (name_url) content to the ListBox2
 
-                    Dim extensionf() As String 'Declaring a string for repo's list (extension)
-                    extensionf = System.IO.File.ReadAllLines("name_extensions.mstore") 'Read all lines from name_extension.mstore to put them into extension()
+                    Dim extensions() As String 'Declaring a string for repo's list (extension)
+                    extensions = System.IO.File.ReadAllLines("name_extensions.mstore") 'Read all lines from name_extension.mstore to put them into extensions()
                     ListBox3.Items.Clear()
-                    ListBox3.Items.AddRange(extensionf) 'Add the repo's list (name_extension) content to the ListBox3
+                    ListBox3.Items.AddRange(extensions) 'Add the repo's list (name_extension) content to the ListBox3
 
-                    Dim erroranimr As String = "false" 'Error false
+                    Dim notfound As String = "false" 'Error false
 
                     Try 'Check if it exist
                         arg1 = "Searching " & arg2 & "..." 'Package name
@@ -128,12 +128,12 @@ Public Class CLI
                     Catch ex As Exception 'Erro for the search
                         CLI_Enablebutton()
                         arg1 = "Package not found" 'If the file can't be found, stop the function
-                        erroranimr = "true" 'Erro True
+                        notfound = "true" 'Erro True
                         CLI_Add_line() 'New line into the CLI
                     End Try
 
-                    'Erroranimr true if the object can't be found?
-                    If erroranimr = "false" Then 'If no error
+                    'notfound is true if the package can't be found
+                    If notfound = "false" Then 'If no error
                         'PROCESS TO DOWNLOAD THE FILE... (IF EXIST)
                         arg1 = "Downloading " & arg2 & "..." 'Downloading package
                         CLI_Add_line() 'New line into the CLI
@@ -198,12 +198,12 @@ Public Class CLI
                     ListBox1.Items.Clear()
                     ListBox1.Items.AddRange(lines) 'Add the repo's list (name) content to the ListBox1
 
-                    Dim extensiof() As String 'Declaring a string for repo's list (extension)
-                    extensiof = System.IO.File.ReadAllLines("name_extensions.mstore") 'Read all lines from name_extension.mstore to put them into extension()
+                    Dim extensions() As String 'Declaring a string for repo's list (extension)
+                    extensions = System.IO.File.ReadAllLines("name_extensions.mstore") 'Read all lines from name_extension.mstore to put them into extensions()
                     ListBox3.Items.Clear()
-                    ListBox3.Items.AddRange(extensiof) 'Add the repo's list (name_extension) content to the ListBox3
+                    ListBox3.Items.AddRange(extensions) 'Add the repo's list (name_extension) content to the ListBox3
 
-                    Dim erroranimr As String = "false" 'Error false
+                    Dim notfound As String = "false" 'Error false
 
                     Try 'Check if it exist
                         arg1 = "Searching " & arg2 & "..." 'Package name
@@ -217,12 +217,12 @@ Public Class CLI
                     Catch ex As Exception 'Erro for the search
                         CLI_Enablebutton()
                         arg1 = "Package not found" 'If the file can't be found, stop the function 
-                        erroranimr = "true" 'Erro True
+                        notfound = "true" 'Erro True
                         CLI_Add_line() 'New line into the CLI
                     End Try
 
-                    'Erroranimr true if the object can't be found?
-                    If erroranimr = "false" Then 'If no error
+                    'notfound is true if the package can't be found
+                    If notfound = "false" Then 'If no error
                         'PROCESS TO LAUNCH THE FILE... (IF EXIST)
                         arg1 = "Launching " & arg2 & "..." 'Launching package
                         CLI_Add_line() 'New line into the CLI
@@ -328,9 +328,9 @@ Public Class CLI
                 ListBox1.Items.Clear()
                 ListBox1.Items.AddRange(lines) 'Add the repo's list (name) content to the ListBox1
 
-                Dim lol As Integer
-                For lol = 0 To ListBox1.Items.Count - 1
-                    CLI_RTB.Text = CLI_RTB.Text & ListBox1.Items(lol) & vbCrLf
+                Dim index As Integer
+                For index = 0 To ListBox1.Items.Count - 1
+                    CLI_RTB.Text = CLI_RTB.Text & ListBox1.Items(index) & vbCrLf
                 Next
                 arg1 = "End of the list" 'End of the list
                 CLI_Add_line() 'New line into the CLI

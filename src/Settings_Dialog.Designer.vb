@@ -56,7 +56,7 @@ Partial Class Settings_Dialog
         Me.PictureBox4 = New System.Windows.Forms.PictureBox()
         Me.Warning_Label1 = New System.Windows.Forms.Label()
         Me.Warning_Label2 = New System.Windows.Forms.Label()
-        Me.LiscenceDownloader = New System.Net.WebClient()
+        Me.LicenseDownloader = New System.Net.WebClient()
         Me.LicenseReader = New System.Windows.Forms.Timer(Me.components)
         Me.ControlPanel_Picture = New System.Windows.Forms.PictureBox()
         Me.Slider = New System.Windows.Forms.Timer(Me.components)
@@ -456,15 +456,15 @@ Partial Class Settings_Dialog
         Me.Warning_Label2.TabIndex = 14
         Me.Warning_Label2.Text = "Be aware when you change this settings."
         '
-        'LiscenceDownloader
+        'LicenseDownloader
         '
-        Me.LiscenceDownloader.BaseAddress = ""
-        Me.LiscenceDownloader.CachePolicy = Nothing
-        Me.LiscenceDownloader.Credentials = Nothing
-        Me.LiscenceDownloader.Encoding = CType(resources.GetObject("LiscenceDownloader.Encoding"), System.Text.Encoding)
-        Me.LiscenceDownloader.Headers = CType(resources.GetObject("LiscenceDownloader.Headers"), System.Net.WebHeaderCollection)
-        Me.LiscenceDownloader.QueryString = CType(resources.GetObject("LiscenceDownloader.QueryString"), System.Collections.Specialized.NameValueCollection)
-        Me.LiscenceDownloader.UseDefaultCredentials = False
+        Me.LicenseDownloader.BaseAddress = ""
+        Me.LicenseDownloader.CachePolicy = Nothing
+        Me.LicenseDownloader.Credentials = Nothing
+        Me.LicenseDownloader.Encoding = CType(resources.GetObject("LicenseDownloader.Encoding"), System.Text.Encoding)
+        Me.LicenseDownloader.Headers = CType(resources.GetObject("LicenseDownloader.Headers"), System.Net.WebHeaderCollection)
+        Me.LicenseDownloader.QueryString = CType(resources.GetObject("LicenseDownloader.QueryString"), System.Collections.Specialized.NameValueCollection)
+        Me.LicenseDownloader.UseDefaultCredentials = False
         '
         'LicenseReader
         '
@@ -559,7 +559,7 @@ Partial Class Settings_Dialog
     Friend WithEvents Version As System.Windows.Forms.Label
     Friend WithEvents About_Title As System.Windows.Forms.Label
     Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
-    Friend WithEvents LiscenceDownloader As System.Net.WebClient
+    Friend WithEvents LicenseDownloader As System.Net.WebClient
     Friend WithEvents LicenseReader As System.Windows.Forms.Timer
     Friend WithEvents Update_Page As System.Windows.Forms.TabPage
     Friend WithEvents remindme_box As System.Windows.Forms.CheckBox

@@ -127,7 +127,7 @@ Public Class Settings_Dialog
 
             ' The file is written relative to the current directory. A bad URI throws here and is
             ' shown in Error_Form instead of ending Load.
-            LiscenceDownloader.DownloadFileAsync(licenseUri, "lisence.txt")
+            LicenseDownloader.DownloadFileAsync(licenseUri, "lisence.txt")
         Catch ex As Exception
 
             Error_Form.Show()
@@ -313,7 +313,7 @@ Public Class Settings_Dialog
     ''' The reader timer only starts after a download that neither failed nor was cancelled.
     ''' Otherwise the About text keeps its built-in resource text.
     ''' </summary>
-    Private Sub LiscenceDownloader_DownloadFileCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles LiscenceDownloader.DownloadFileCompleted
+    Private Sub LicenseDownloader_DownloadFileCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles LicenseDownloader.DownloadFileCompleted
         If e.Error Is Nothing AndAlso Not e.Cancelled Then
             LicenseReader.Start()
         End If

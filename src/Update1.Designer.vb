@@ -23,7 +23,7 @@ Partial Class Update1
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Update1))
         Me.TabControl1 = New System.Windows.Forms.TabControl
         Me.TabPage1 = New System.Windows.Forms.TabPage
-        Me.urla = New System.Windows.Forms.Label
+        Me.Url_Download = New System.Windows.Forms.Label
         Me.Cancel_ListUpdate = New System.Windows.Forms.Button
         Me.Next_ListUpdate = New System.Windows.Forms.Button
         Me.Label1_ListUpdate = New System.Windows.Forms.Label
@@ -37,7 +37,7 @@ Partial Class Update1
         Me.Cancel_Download = New System.Windows.Forms.Button
         Me.Label_DownloadUpdate = New System.Windows.Forms.Label
         Me.TabPage3 = New System.Windows.Forms.TabPage
-        Me.fjfjf = New System.Windows.Forms.Label
+        Me.Command_Install = New System.Windows.Forms.Label
         Me.ListBox_Install = New System.Windows.Forms.ListBox
         Me.Bypass_Install = New System.Windows.Forms.Button
         Me.Install_Button = New System.Windows.Forms.Button
@@ -95,7 +95,7 @@ Partial Class Update1
         Me.TabPage1.BackColor = System.Drawing.Color.CadetBlue
         Me.TabPage1.BackgroundImage = My.Resources.Resources.gradient
         Me.TabPage1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.TabPage1.Controls.Add(Me.urla)
+        Me.TabPage1.Controls.Add(Me.Url_Download)
         Me.TabPage1.Controls.Add(Me.Cancel_ListUpdate)
         Me.TabPage1.Controls.Add(Me.Next_ListUpdate)
         Me.TabPage1.Controls.Add(Me.Label1_ListUpdate)
@@ -107,16 +107,16 @@ Partial Class Update1
         Me.TabPage1.TabIndex = 0
         Me.TabPage1.Text = "TabPage1"
         '
-        'urla
+        'Url_Download
         '
-        Me.urla.AutoSize = True
-        Me.urla.BackColor = System.Drawing.Color.Transparent
-        Me.urla.Location = New System.Drawing.Point(3, 263)
-        Me.urla.Name = "urla"
-        Me.urla.Size = New System.Drawing.Size(39, 13)
-        Me.urla.TabIndex = 13
-        Me.urla.Text = "Label1"
-        Me.urla.Visible = False
+        Me.Url_Download.AutoSize = True
+        Me.Url_Download.BackColor = System.Drawing.Color.Transparent
+        Me.Url_Download.Location = New System.Drawing.Point(3, 263)
+        Me.Url_Download.Name = "Url_Download"
+        Me.Url_Download.Size = New System.Drawing.Size(39, 13)
+        Me.Url_Download.TabIndex = 13
+        Me.Url_Download.Text = "Label1"
+        Me.Url_Download.Visible = False
         '
         'Cancel_ListUpdate
         '
@@ -275,7 +275,7 @@ Partial Class Update1
         Me.TabPage3.BackColor = System.Drawing.Color.Gainsboro
         Me.TabPage3.BackgroundImage = My.Resources.Resources.vista_background
         Me.TabPage3.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.TabPage3.Controls.Add(Me.fjfjf)
+        Me.TabPage3.Controls.Add(Me.Command_Install)
         Me.TabPage3.Controls.Add(Me.ListBox_Install)
         Me.TabPage3.Controls.Add(Me.Bypass_Install)
         Me.TabPage3.Controls.Add(Me.Install_Button)
@@ -292,14 +292,14 @@ Partial Class Update1
         Me.TabPage3.TabIndex = 2
         Me.TabPage3.Text = "TabPage3"
         '
-        'fjfjf
+        'Command_Install
         '
-        Me.fjfjf.AutoSize = True
-        Me.fjfjf.Location = New System.Drawing.Point(74, 288)
-        Me.fjfjf.Name = "fjfjf"
-        Me.fjfjf.Size = New System.Drawing.Size(39, 13)
-        Me.fjfjf.TabIndex = 11
-        Me.fjfjf.Text = "Label1"
+        Me.Command_Install.AutoSize = True
+        Me.Command_Install.Location = New System.Drawing.Point(74, 288)
+        Me.Command_Install.Name = "Command_Install"
+        Me.Command_Install.Size = New System.Drawing.Size(39, 13)
+        Me.Command_Install.TabIndex = 11
+        Me.Command_Install.Text = "Label1"
         '
         'ListBox_Install
         '
@@ -652,9 +652,9 @@ Partial Class Update1
     Friend WithEvents Reboot_Later_End As System.Windows.Forms.Button
     Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
     Friend WithEvents WebClient_List As System.Net.WebClient
-    Friend WithEvents urla As System.Windows.Forms.Label
+    Friend WithEvents Url_Download As System.Windows.Forms.Label
     Friend WithEvents UnZip As System.Diagnostics.Process
     Friend WithEvents Install_Update As System.Diagnostics.Process
-    Friend WithEvents fjfjf As System.Windows.Forms.Label
+    Friend WithEvents Command_Install As System.Windows.Forms.Label
     Friend WithEvents Check_progresbar As System.Windows.Forms.Timer
 End Class

@@ -7,7 +7,7 @@ Public Class Update1
     Private download_url_string As String = "http://store-updates.example/mstore/" & My.Settings.OSShortName & "/update.7z"
 
     Private Sub Update_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        urla.Text = download_url_string
+        Url_Download.Text = download_url_string
         Update_Number = 0
         Installed_Number = 0
 
@@ -148,7 +148,7 @@ Public Class Update1
         Install_Update.StartInfo.Arguments = "update """ & Application.StartupPath & "\update\" & ListBox_Install.SelectedItem.ToString & """"
         Install_Update.StartInfo.FileName = "C:\Windows\System32\wusa.exe"
 
-        fjfjf.Text = "update " & Application.StartupPath & "\update\" & ListBox_Install.SelectedItem.ToString
+        Command_Install.Text = "update " & Application.StartupPath & "\update\" & ListBox_Install.SelectedItem.ToString
         Install_Update.Start()
     End Sub
 
@@ -163,7 +163,7 @@ Public Class Update1
 
                 Install_Update.StartInfo.Arguments = "update """ & Application.StartupPath & "\update\" & ListBox_Install.SelectedItem.ToString & """"
                 Install_Update.StartInfo.FileName = "C:\Windows\System32\wusa.exe"
-                fjfjf.Text = "update " & Application.StartupPath & "\update\" & ListBox_Install.SelectedItem.ToString
+                Command_Install.Text = "update " & Application.StartupPath & "\update\" & ListBox_Install.SelectedItem.ToString
                 Install_Update.Start()
             End If
         Catch ex As Exception
