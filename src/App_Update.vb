@@ -11,19 +11,19 @@ Public Class App_Update
             ' Interval is in milliseconds: 300000 = 5 minutes, 1800000 = 30 minutes, 3600000 = 1
             ' hour. Each index matches the order of the SelectedTime items, so reordering that
             ' list changes the delays.
-            SleepTimer.Interval = "300000"
+            SleepTimer.Interval = 300000
             SleepTimer.Start()
             Me.Visible = False
             ' CheckWindow closes this hidden dialog once neither Home_Form nor Settings_Dialog is
             ' visible, so no reminder comes after the app is closed.
             CheckWindow.Start()
         ElseIf SelectedTime.SelectedIndex = 1 Then
-            SleepTimer.Interval = "1800000"
+            SleepTimer.Interval = 1800000
             SleepTimer.Start()
             Me.Visible = False
             CheckWindow.Start()
         ElseIf SelectedTime.SelectedIndex = 2 Then
-            SleepTimer.Interval = "3600000"
+            SleepTimer.Interval = 3600000
             SleepTimer.Start()
             Me.Visible = False
             CheckWindow.Start()

@@ -14,7 +14,7 @@ Public Class Checking_PC
             Dim Pri = New System.Drawing.Text.PrivateFontCollection()
             Pri.AddFontFile(Application.StartupPath & "/font/Segoe UI.ttf")
             Label_CheckingPC.Font = New System.Drawing.Font(Pri.Families(0), 20, FontStyle.Regular)
-            Windows = My.Computer.Info.OSFullName.ToString
+            Windows = My.Computer.Info.OSFullName
         Else
             Label_CheckingPC.Font = New System.Drawing.Font("Segoe UI", 20, FontStyle.Regular)
         End If

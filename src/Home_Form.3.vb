@@ -269,23 +269,17 @@ Partial Public Class Home_Form
 
     Sub design()
         'GalleRix apps load
-        Dim appsliststream As New System.IO.StreamReader("alist.mstore")
         Dim applines() As String
         applines = File.ReadAllLines("alist.mstore")
         NameList.Items.AddRange(applines)
         'GalleRix extension load 
-        Dim extlist As New System.IO.StreamReader("alist.mstore")
         Dim elines() As String
         elines = File.ReadAllLines("elist.mstore")
         ExtensionList.Items.AddRange(elines)
         'GalleRix URL load
-        Dim urllist As New System.IO.StreamReader("ulist.mstore")
         Dim ulines() As String
         ulines = File.ReadAllLines("ulist.mstore")
         Me.URLList.Items.AddRange(ulines)
-        appsliststream.Close()
-        extlist.Close()
-        urllist.Close()
         OpenSlider1.ImageLocation = My.Settings.Server + "mstore/sliders/openslider1.png"
         OpenBox1.ImageLocation = My.Settings.Server + "mstore/sliders/openbox1.png"
         OpenBox2.ImageLocation = My.Settings.Server + "mstore/sliders/openbox2.png"
@@ -402,13 +396,13 @@ Partial Public Class Home_Form
 
         Else
             If My.Settings.Language = "EN" Then
-                Dim result As MsgBoxResult = MsgBox("No download in progress.", vbInformation)
+                MsgBox("No download in progress.", vbInformation)
             End If
             If My.Settings.Language = "FR" Then
-                Dim result As MsgBoxResult = MsgBox("Pas de téléchargement en cours.", vbInformation)
+                MsgBox("Pas de téléchargement en cours.", vbInformation)
             End If
             If My.Settings.Language = "RU" Then
-                Dim result As MsgBoxResult = MsgBox("Нет загрузки в процессе.", vbInformation)
+                MsgBox("Нет загрузки в процессе.", vbInformation)
             End If
 
         End If
@@ -580,9 +574,8 @@ Partial Public Class Home_Form
     Private Sub Downloader_DownloadProgressChanged(sender As Object, e As System.Net.DownloadProgressChangedEventArgs) Handles Downloader.DownloadProgressChanged
         ProgressBar1.Value = e.ProgressPercentage
         DownloadPercent.Text = e.ProgressPercentage & " %"
-        Dim speedTemp As Decimal = CDec(e.BytesReceived / Math.Max(sw.ElapsedMilliseconds, 1) / 1000)
-        Dim sus As Decimal = Math.Round(speedTemp, 2)
-        SpeedMeter.Text = sus.ToString + " MB/s"
+        Dim speed As Decimal = e.BytesReceived / Math.Max(sw.ElapsedMilliseconds, 1) / 1000
+        SpeedMeter.Text = Math.Round(speed, 2).ToString + " MB/s"
         'GalleRix download speed
     End Sub
 

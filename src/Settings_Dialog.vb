@@ -121,8 +121,7 @@ Public Class Settings_Dialog
 
         Try
 
-            Dim file_to_read = My.Settings.Server & "/mstore/lisence/liscence." & My.Settings.Language & ".txt"
-            Dim licenseUri As Uri = New Uri(file_to_read)
+            Dim licenseUri As Uri = New Uri(My.Settings.Server & "/mstore/lisence/liscence." & My.Settings.Language & ".txt")
 
 
             ' The file is written relative to the current directory. A bad URI throws here and is
@@ -190,7 +189,7 @@ Public Class Settings_Dialog
             Label_Settings.Font = New Font("Segoe UI", 20, FontStyle.Regular)
         End If
 
-        OSName_Settings.Text = My.Computer.Info.OSFullName.ToString
+        OSName_Settings.Text = My.Computer.Info.OSFullName
         SelectServer_Settings.Text = My.Settings.Server
 
         If remindme_box.Checked = True Then

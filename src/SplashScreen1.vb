@@ -80,7 +80,7 @@ Public NotInheritable Class SplashScreen1
         End If
         TopMost = True
         ' Detecting Windows version
-        Windows = My.Computer.Info.OSFullName.ToString
+        Windows = My.Computer.Info.OSFullName
         ' Load application infos.
         Version.Text = Version.Text & My.Application.Info.Version.ToString
         Copyright.Text = My.Application.Info.Copyright
@@ -121,10 +121,9 @@ Public NotInheritable Class SplashScreen1
 
     Private Sub CloseTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseTimer.Tick
         Try
-            Dim myEntry As System.Net.IPHostEntry
             ' Only name resolution is tested; no connection is opened. Any exception, not only a
             ' network failure, takes the error path.
-            myEntry = System.Net.Dns.GetHostEntry("networkcheck.kde.org")
+            System.Net.Dns.GetHostEntry("networkcheck.kde.org")
             Updating_Repo.Show()
             Close()
         Catch ex As Exception

@@ -84,7 +84,7 @@ Public Class Update1
     End Sub
 
     Private Sub Checker_Download_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Checker_Download.Tick
-        If ProgressBar_Download.Value = "100" Then
+        If ProgressBar_Download.Value = 100 Then
             TabControl1.SelectedIndex = 2
             Checker_Download.Stop()
         End If
@@ -103,7 +103,7 @@ Public Class Update1
     End Sub
 
     Private Sub Checker_Installer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Checker_Installer.Tick
-        If Installed_Number = Update_Number Or ProgressBar_Install.Value = "100" Then
+        If Installed_Number = Update_Number Or ProgressBar_Install.Value = 100 Then
             Checker_Installer.Stop()
             Bypass_Installer.Stop()
             TabControl1.SelectedIndex = 3
@@ -157,7 +157,7 @@ Public Class Update1
         Try
             update_installed += 1
             If update_installed = Update_Number Then
-                ProgressBar_Install.Value = "100"
+                ProgressBar_Install.Value = 100
             Else
                 ListBox_Install.SelectedIndex += 1
 
