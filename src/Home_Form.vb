@@ -34,21 +34,8 @@ Partial Public Class Home_Form
     Friend WithEvents UpdateLabel2 As System.Windows.Forms.Label
     Friend WithEvents Separator_2 As System.Windows.Forms.Label
     Friend WithEvents NameList As System.Windows.Forms.ListBox
-    ''' <summary>
-    ''' This client shares the one-request-at-a-time rule, so a second download must wait until
-    ''' IsBusy is False. Its async events are raised on the synchronization context captured when
-    ''' the operation starts, which is the UI thread when started from a form event. CancelAsync
-    ''' does not stop the completed event. That event still fires, with Cancelled set to True.
-    ''' </summary>
     Friend WithEvents Downloader As System.Net.WebClient
-    ''' <summary>
-    ''' Each SaveFileDialog keeps its own FileName and InitialDirectory between ShowDialog calls.
-    ''' Values set on this dialog do not carry over to SaveMyDownload.
-    ''' </summary>
     Friend WithEvents SaveMyHomeDownload As System.Windows.Forms.SaveFileDialog
-    ''' <summary>
-    ''' A NotifyIcon stays in the tray until Visible is set to False or the icon is disposed.
-    ''' </summary>
     Friend WithEvents MIcon As System.Windows.Forms.NotifyIcon
     Friend WithEvents ExtensionList As System.Windows.Forms.ListBox
     Friend WithEvents DownloadPercent As System.Windows.Forms.Label
@@ -89,22 +76,9 @@ Partial Public Class Home_Form
     Friend WithEvents UpdateLabel13 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
 
-    ''' <summary>
-    ''' Class-level Dim fields are Private. Both strings start as Nothing, not an empty string. The
-    ''' VB = operator treats Nothing as equal to "", but calling a member such as Length before
-    ''' assignment throws NullReferenceException.
-    ''' </summary>
     Dim DownloadName As String
     Dim FinalName As String
-    ''' <summary>
-    ''' Boolean fields start as False, so before any assignment the form reads as having no download
-    ''' in progress, none canceled, and IsDownloadApps off.
-    ''' </summary>
     Dim IsDownloadInProgress As Boolean
-    ''' <summary>
-    ''' This field is declared without New, so it stays Nothing until code assigns a Stopwatch.
-    ''' Calling Start, Elapsed or Reset before that throws NullReferenceException.
-    ''' </summary>
     Dim sw As Stopwatch
     Dim IsDownloadCanceled As Boolean
     Dim IsDownloadApps As Boolean

@@ -8,7 +8,7 @@ Public Class StartTests
                             Forms.SplashScreen1.Show()
                             Assert.True(WaitFor(Function() Shown(Of Error_Form)() IsNot Nothing))
                         End Sub)
-                Assert.Equal("http://main-host.example/", Settings.Server)
+                Assert.Equal(Server.Address, Settings.Server)
                 Assert.Equal("EN", Settings.Language)
                 Assert.Equal("NONE", Settings.OSShortName)
                 Assert.False(File.Exists("GalleRix Setup.exe"))
